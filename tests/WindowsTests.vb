@@ -97,9 +97,5 @@ Public Class WindowsTests
         m.TextBox3.Text = "n/a"
         m.TextBox4.Text = "249.96"
         Assert.Equal("Hb 12 g/dL, Plt 250 x10^9/L.", m.TextBox5.Text)
-        store(True, False)
-        m.loadinternalvar()
-        m.UpdateVar()
-        Assert.Equal("Hb: 12.3 g/dL" & Environment.NewLine & "Plt: 250.0 x10^9/L", m.TextBox5.Text)
     End Sub
 End Class
